@@ -13,11 +13,13 @@ Public Class Form1
 
         If (nudActive.Value > Val(tbxTotal.Text)) Or (nudActive.Value < 0) Then
             MsgBox("Invalid board number, Pls retry!!", , "Error!!")
+            Exit Sub
         End If
 
         lRet = P100X_ActiveBoard(CShort(Val(nudActive.Value)))
         If lRet <> 0 Then
             MsgBox("Fail to active the board!!")
+            Exit Sub
         End If
 
 
