@@ -16,7 +16,7 @@ Public Class Form1
             Exit Sub
         End If
 
-        lRet = P100X_ActiveBoard(CShort(Val(nudActive.Value)))
+        lRet = P100X_ActiveBoard(CShort(nudActive.Value))
         If lRet <> 0 Then
             MsgBox("Fail to active the board!!")
             Exit Sub
@@ -25,7 +25,7 @@ Public Class Form1
 
         Dim lResult As Object
 
-        lResult = P100X_GetConfigAddressSpace(CShort(Val(nudActive.Value)), wTimer, wDio, wAd)
+        lResult = P100X_GetConfigAddressSpace(CShort(nudActive.Value), wTimer, wDio, wAd)
 
         If lResult = 0 Then
             ' Hex writes a negative Short as four digits, so -1 shows as FFFF.
@@ -88,7 +88,7 @@ Public Class Form1
         tbxTotal.Text = CStr(wTotalBoard)
         ' Board numbers are zero-based, so two boards give 0 to 1. With no boards this sets -1,
         ' and setting Minimum to 0 next lifts Maximum back to 0.
-        nudActive.Maximum = CDec(wTotalBoard - 1)
+        nudActive.Maximum = wTotalBoard - 1
         nudActive.Minimum = 0
 
     End Sub
