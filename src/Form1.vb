@@ -23,11 +23,7 @@ Public Class Form1
         End If
 
 
-        Dim lResult As Object
-
-        lResult = P100X_GetConfigAddressSpace(CShort(nudActive.Value), wTimer, wDio, wAd)
-
-        If lResult = 0 Then
+        If P100X_GetConfigAddressSpace(CShort(nudActive.Value), wTimer, wDio, wAd) = 0 Then
             ' Hex writes a negative Short as four digits, so -1 shows as FFFF.
             tbxTimer.Text = Hex(wTimer)
             tbxDIO.Text = Hex(wDio)
